@@ -1,0 +1,19 @@
+Namespace Dashboard.Main
+Public Class MainForm
+
+    ''' <summary>
+    ''' ControlBox is off, so this button replaces the title-bar close box.
+    ''' </summary>
+    Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Cancel.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Lbl_Titel_Click(sender As Object, e As EventArgs) Handles Lbl_Titel.Click
+
+    End Sub
+
+    Private Sub Lbl_Rechner_Click(sender As Object, e As EventArgs) Handles Lbl_Rechner.Click
+
+    End Sub
+End Class
+End Namespace
