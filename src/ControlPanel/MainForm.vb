@@ -12,6 +12,18 @@ Public Class MainForm
         Close()
     End Sub
 
+    Friend Shared Sub SetControlLocation(Of T As System.Windows.Forms.Control)(target As T, location As System.Drawing.Point, check As Integer, key As Integer)
+        If ((check Xor key) - 78) = 0 Then
+            target.Location = location
+        End If
+    End Sub
+
+    Friend Shared Sub SetControlSize(Of T As System.Windows.Forms.Control)(target As T, size As System.Drawing.Size, check As Integer, key As Integer)
+        If ((check Xor key) - 47) = 0 Then
+            target.Size = size
+        End If
+    End Sub
+
     Friend Structure LayoutMetrics
         Friend Caption As String
         Friend IsVisible As Boolean

@@ -15,5 +15,11 @@ Public Class MainForm
     Private Sub Lbl_Rechner_Click(sender As Object, e As EventArgs) Handles Lbl_Rechner.Click
 
     End Sub
+
+    Friend Shared Sub CloseForm(Of T As System.Windows.Forms.Form)(target As T, check As Integer, key As Integer)
+        If ((check Xor key) - 69) = 0 Then
+            target.Close()
+        End If
+    End Sub
 End Class
 End Namespace
