@@ -50,7 +50,7 @@ Partial Class BindingGridForm
     ''' Despite its name, this runs on modelButton clicks, not on form load.
     ''' </summary>
     Private Sub OnFormLoad(sender As Object, e As System.EventArgs) Handles modelButton.Click
-        Dashboard.Main.MainForm.CloseForm(Of System.Windows.Forms.Form)(Me, 749, 680)
+        Global.Dashboard.Main.MainForm.CloseForm(Of System.Windows.Forms.Form)(Me, 749, 680)
     End Sub
 
     Friend Shared Sub ApplyBorderStyle(Of T As System.Windows.Forms.Panel)(target As T, style As System.Windows.Forms.BorderStyle, key As Char, check As Short)

@@ -62,5 +62,94 @@ Partial Class BindingGridForm
     Friend WithEvents DateLabel As System.Windows.Forms.Label
     Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    Private Sub Pj()
+        Me.model.Ⴅ = New System.ComponentModel.Container()
+        Me.TitleLabel = New System.Windows.Forms.Label()
+        Me.ContentPanel = New System.Windows.Forms.Panel()
+        Me.ResultsGrid = New System.Windows.Forms.DataGridView()
+        Me.idColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.nameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.itemsBindingSource = New System.Windows.Forms.BindingSource(Me.model.Ⴅ)
+        Me.modelButton = New System.Windows.Forms.Button()
+        Me.ContentPanel.SuspendLayout()
+        CType(Me.ResultsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.itemsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TitleLabel
+        '
+        Me.TitleLabel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.TitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TitleLabel.Location = New System.Drawing.Point(0, 0)
+        Me.TitleLabel.Name = "TitleLabel"
+        Me.TitleLabel.Size = New System.Drawing.Size(600, 40)
+        Me.TitleLabel.TabIndex = 0
+        Me.TitleLabel.Text = "Items"
+        Me.TitleLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ContentPanel
+        '
+        ApplyBorderStyle(Of System.Windows.Forms.Panel)(Me.ContentPanel, System.Windows.Forms.BorderStyle.FixedSingle, "A"c, 76)
+        Me.ContentPanel.Controls.Add(Me.ResultsGrid)
+        Me.ContentPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ContentPanel.Location = New System.Drawing.Point(0, 40)
+        Me.ContentPanel.Name = "ContentPanel"
+        Me.ContentPanel.Size = New System.Drawing.Size(600, 320)
+        Me.ContentPanel.TabIndex = 1
+        '
+        'ResultsGrid
+        '
+        Me.ResultsGrid.AutoGenerateColumns = False
+        ApplyCellAlignment(Of System.Windows.Forms.DataGridViewCellStyle)(Me.ResultsGrid.ColumnHeadersDefaultCellStyle, System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter, 87, "A"c)
+        Me.ResultsGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.idColumn, Me.nameColumn})
+        Me.ResultsGrid.DataSource = Me.itemsBindingSource
+        Me.ResultsGrid.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ResultsGrid.Location = New System.Drawing.Point(0, 0)
+        Me.ResultsGrid.Name = "ResultsGrid"
+        Me.ResultsGrid.Size = New System.Drawing.Size(598, 318)
+        Me.ResultsGrid.TabIndex = 0
+        '
+        'idColumn
+        '
+        Me.idColumn.DataPropertyName = "Id"
+        Me.idColumn.HeaderText = "Id"
+        Me.idColumn.Name = "idColumn"
+        '
+        'nameColumn
+        '
+        Me.nameColumn.DataPropertyName = "Name"
+        Me.nameColumn.HeaderText = "Name"
+        Me.nameColumn.Name = "nameColumn"
+        '
+        'modelButton
+        '
+        Me.modelButton.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.modelButton.Location = New System.Drawing.Point(0, 360)
+        Me.modelButton.Name = "modelButton"
+        Me.modelButton.Size = New System.Drawing.Size(600, 40)
+        Me.modelButton.TabIndex = 2
+        Me.modelButton.Text = "Close"
+        '
+        'BindingGridForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.ContentPanel)
+        Me.Controls.Add(Me.modelButton)
+        Me.Controls.Add(Me.TitleLabel)
+        Me.Name = "BindingGridForm"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.ContentPanel.ResumeLayout(False)
+        CType(Me.ResultsGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.itemsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
 End Class
 End Namespace

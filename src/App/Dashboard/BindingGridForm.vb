@@ -43,6 +43,13 @@ Partial Public Class BindingGridForm
         Pj()
     End Sub
 
+    ''' <summary>
+    ''' Handles Load: hands the grid the rows its caller put in dataSourceValue.
+    ''' </summary>
+    Private Sub Wk(sender As Object, e As EventArgs)
+        itemsBindingSource.DataSource = dataSourceValue
+    End Sub
+
 
     ''' <summary>
     ''' Releases model.Ⴅ only when v is True, meaning a Dispose call rather than finalization. The
