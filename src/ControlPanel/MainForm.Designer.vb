@@ -30,6 +30,8 @@ Partial Class MainForm
         Me.amodv = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
+        Me.StateValue = New System.Windows.Forms.Timer(Me.components)
+        Me.CurrentItem = New System.Windows.Forms.DataGridView()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataTable1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -73,6 +75,7 @@ Partial Class MainForm
         '
         Me.DataSet1.DataSetName = "NewDataSet"
         Me.DataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.DataSet1.Tables.Add("Table1").Columns.Add("NF-AF")
         '
         'DataTable1BindingSource
         '
