@@ -105,7 +105,6 @@ Partial Class BindingGridForm
         Me.ResultsGrid.AutoGenerateColumns = False
         ApplyCellAlignment(Of System.Windows.Forms.DataGridViewCellStyle)(Me.ResultsGrid.ColumnHeadersDefaultCellStyle, System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter, 87, "A"c)
         Me.ResultsGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.idColumn, Me.nameColumn})
-        Me.ResultsGrid.DataSource = Me.itemsBindingSource
         Me.ResultsGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ResultsGrid.Location = New System.Drawing.Point(0, 0)
         Me.ResultsGrid.Name = "ResultsGrid"

@@ -44,10 +44,12 @@ Partial Public Class BindingGridForm
     End Sub
 
     ''' <summary>
-    ''' Handles Load: hands the grid the rows its caller put in dataSourceValue.
+    ''' Handles Load: hands the grid the rows its caller put in dataSourceValue. The grid is bound
+    ''' only once its source holds them, as Mono maps the columns to the rows when it is bound.
     ''' </summary>
     Private Sub Wk(sender As Object, e As EventArgs)
         itemsBindingSource.DataSource = dataSourceValue
+        ResultsGrid.DataSource = itemsBindingSource
     End Sub
 
 
