@@ -6,13 +6,13 @@ Namespace e0EB
         ''' Holds the container of a form's components.
         ''' </summary>
         Friend Structure GridModel
-            Friend Ⴅ As System.ComponentModel.IContainer
+            Friend Components As System.ComponentModel.IContainer
         End Structure
 
         ''' <summary>
         ''' Registers the handler on the form's Load event.
         ''' </summary>
-        Friend Shared Sub s6(Of T As System.Windows.Forms.Form, THandler)(target As T, handler As THandler, key As Char, check As Integer)
+        Friend Shared Sub AddLoadHandler(Of T As System.Windows.Forms.Form, THandler)(target As T, handler As THandler, key As Char, check As Integer)
             If ((AscW(key) Xor check) - 89) = 0 Then
                 AddHandler target.Load, DirectCast(CObj(handler), System.EventHandler)
             End If

@@ -65,14 +65,14 @@ Partial Class BindingGridForm
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    Private Sub Pj()
-        Me.model.Ⴅ = New System.ComponentModel.Container()
+    Private Sub InitializeComponent()
+        Me.model.Components = New System.ComponentModel.Container()
         Me.TitleLabel = New System.Windows.Forms.Label()
         Me.ContentPanel = New System.Windows.Forms.Panel()
         Me.ResultsGrid = New System.Windows.Forms.DataGridView()
         Me.idColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.nameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.itemsBindingSource = New System.Windows.Forms.BindingSource(Me.model.Ⴅ)
+        Me.itemsBindingSource = New System.Windows.Forms.BindingSource(Me.model.Components)
         Me.modelButton = New System.Windows.Forms.Button()
         Me.ContentPanel.SuspendLayout()
         CType(Me.ResultsGrid, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -46,10 +46,7 @@ Partial Class BindingGridForm
     Friend WithEvents modelList As System.Windows.Forms.BindingSource
     Friend WithEvents modelSelection As System.Windows.Forms.BindingSource
 
-    ''' <summary>
-    ''' Despite its name, this runs on modelButton clicks, not on form load.
-    ''' </summary>
-    Private Sub OnFormLoad(sender As Object, e As System.EventArgs) Handles modelButton.Click
+    Private Sub modelButton_Click(sender As Object, e As System.EventArgs) Handles modelButton.Click
         Global.Dashboard.Main.MainForm.CloseForm(Of System.Windows.Forms.Form)(Me, 749, 680)
     End Sub
 

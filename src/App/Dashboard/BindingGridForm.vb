@@ -37,39 +37,38 @@ Partial Public Class BindingGridForm
     Private model As EventBinder.GridModel
 
     Sub New()
-        ' Runs before Pj, so the EventBinder registration of Wk is already in place when Pj runs.
+        ' Runs before InitializeComponent, so the Load handler is already registered when it runs.
         ' Keep this order if either call moves.
-        EventBinder.s6(Of Form, EventHandler)(Me, AddressOf Wk, ChrW(829), 868)
-        Pj()
+        EventBinder.AddLoadHandler(Of Form, EventHandler)(Me, AddressOf BindingGridForm_Load, ChrW(829), 868)
+        InitializeComponent()
     End Sub
 
     ''' <summary>
     ''' Handles Load: hands the grid the rows its caller put in dataSourceValue. The grid is bound
     ''' only once its source holds them, as Mono maps the columns to the rows when it is bound.
     ''' </summary>
-    Private Sub Wk(sender As Object, e As EventArgs)
+    Private Sub BindingGridForm_Load(sender As Object, e As EventArgs)
         itemsBindingSource.DataSource = dataSourceValue
         ResultsGrid.DataSource = itemsBindingSource
     End Sub
 
 
     ''' <summary>
-    ''' Releases model.Ⴅ only when v is True, meaning a Dispose call rather than finalization. The
-    ''' base form is disposed in every case.
+    ''' Releases model.Components only when disposing is True, meaning a Dispose call rather than
+    ''' finalization. The base form is disposed in every case.
     ''' </summary>
-    Protected Overrides Sub Dispose(v As Boolean)
+    Protected Overrides Sub Dispose(disposing As Boolean)
         Try
-            If v Then
-                ' If model holds no Ⴅ, its Dispose call is skipped.
-                Dim w As Boolean = model.Ⴅ IsNot Nothing
-                If w Then
-                    model.Ⴅ.Dispose()
+            If disposing Then
+                ' If model holds no Components, its Dispose call is skipped.
+                If model.Components IsNot Nothing Then
+                    model.Components.Dispose()
                 End If
             End If
         Finally
             ' Placed in Finally so the form's own components are still released if disposing
-            ' model.Ⴅ throws.
-            MyBase.Dispose(v)
+            ' model.Components throws.
+            MyBase.Dispose(disposing)
         End Try
     End Sub
 End Class
