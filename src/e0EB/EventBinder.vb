@@ -18,13 +18,13 @@ Namespace e0EB
             End If
         End Sub
 
-        Friend Shared Sub Db(Of T As System.Windows.Forms.Control, TValue)(target As T, value As TValue, check As Integer, key As Char)
+        Friend Shared Sub SetButtonText(Of T As System.Windows.Forms.Control, TValue)(target As T, value As TValue, check As Integer, key As Char)
             If ((check Xor AscW(key)) - 67) = 0 Then
                 target.Text = DirectCast(CObj(value), String)
             End If
         End Sub
 
-        Friend Shared Sub Jk(Of TValue, T As System.Windows.Forms.Control)(target As T, value As TValue, check As Integer, key As Integer)
+        Friend Shared Sub SetLabelText(Of TValue, T As System.Windows.Forms.Control)(target As T, value As TValue, check As Integer, key As Integer)
             If ((check Xor key) - 0) = 0 Then
                 target.Text = DirectCast(CObj(value), String)
             End If

@@ -10,7 +10,7 @@ Namespace Caching.Helpers
             End If
         End Sub
 
-        Friend Shared Sub Jz68(Of TFont, T As System.Windows.Forms.Control)(target As T, font As TFont, key As Char, check As Integer)
+        Friend Shared Sub SetControlFont(Of TFont, T As System.Windows.Forms.Control)(target As T, font As TFont, key As Char, check As Integer)
             If ((AscW(key) Xor check) - 1) = 0 Then
                 target.Font = DirectCast(CObj(font), System.Drawing.Font)
             End If
