@@ -51,7 +51,7 @@ Public Class DialogTests
             Dim size As Size = form.ActionButton.Size
             ControlPanel.MainForm.SetControlSize(Of Control)(form.ActionButton, New Size(10, 10), 340, 378)
             Assert.Equal(size, form.ActionButton.Size)
-            e0EB.EventBinder.SetLabelText(Of String, Label)(form.StatusLabel, "YES", 185, 184)
+            App.Support.EventBinder.SetLabelText(Of String, Label)(form.StatusLabel, "YES", 185, 184)
             Assert.Equal("NO", form.StatusLabel.Text)
         End Using
     End Sub

@@ -1,4 +1,4 @@
-Imports e0EB
+Imports App.Support
 Namespace App.Dashboard
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class BindingGridForm

@@ -1,4 +1,4 @@
-Namespace e0EB
+Namespace App.Support
 
     Friend NotInheritable Class EventBinder
 

@@ -1,4 +1,4 @@
-Namespace j4K
+Namespace App.Support
 
     Friend NotInheritable Class NameHelper
 

@@ -1,4 +1,4 @@
-Namespace Dr
+Namespace App.Support
 
     Friend NotInheritable Class LayoutHelper
 
